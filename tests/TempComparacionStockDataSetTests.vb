@@ -26,28 +26,15 @@ Public Class TempComparacionStockDataSetTests
 
     <Fact>
     Public Sub FillAndRead()
-        Dim t = New TempComparacionStockDataSet().TempComparacionStock
-        Dim r1 = t.AddTempComparacionStockRow(Libro, 1, 10S, 8S, 9S, Fecha, Fecha.AddDays(2))
-        Dim r2 = t.NewTempComparacionStockRow()
-        r2.Libro_Id = Guid.NewGuid()
-        r2.CodSuc = 7
-        r2.StkPr = 5S
-        t.AddTempComparacionStockRow(r2)
-
-        Assert.Equal(2, t.Count)
-        Assert.Same(r1, t(0))
+        Dim t = Filled().TempComparacionStock
+        AssertFilledRows(t)
         Assert.Equal(Libro, t(0).Libro_Id)
-        Assert.Equal(1, t(0).CodSuc)
-        Assert.Equal(New Short() {10S, 8S, 9S}, New Short() {t(0).StkPr, t(0).StkCn, t(0).StkAud})
-        Assert.Equal(Fecha, t(0).FeGr)
-        Assert.Equal(Fecha.AddDays(2), t(0).FeGrAud)
-        Assert.Equal(7, t(1).CodSuc)
-        Assert.Equal(5S, t(1).StkPr)
+        Assert.Equal(New Integer() {1, 2}, New Integer() {t(0).CodSuc, t(1).CodSuc})
         Dim vistas As New List(Of TempComparacionStockRow)
         For Each r As TempComparacionStockRow In t
             vistas.Add(r)
         Next
-        Assert.Equal(New TempComparacionStockRow() {r1, r2}, vistas)
+        Assert.Equal(New TempComparacionStockRow() {t(0), t(1)}, vistas)
     End Sub
 
     <Fact>
